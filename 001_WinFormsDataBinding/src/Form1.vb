@@ -21,6 +21,7 @@ Public Class Form1
                                                     "PocetDniDoSplatnosti",
                                                     New Converter.PocetDniToColorConverter,
                                                     Nothing))
+        AddHandler dtDatumSplatnosti.ValueChanged, Sub() FakturaViewModelBindingSource.ResetBindings(False)
 
     End Sub
 
