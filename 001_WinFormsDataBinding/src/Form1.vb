@@ -21,7 +21,6 @@ Public Class Form1
                                                     "PocetDniDoSplatnosti",
                                                     New Converter.PocetDniToColorConverter,
                                                     Nothing))
-        AddHandler dtDatumSplatnosti.ValueChanged, Sub() FakturaViewModelBindingSource.ResetBindings(False)
 
     End Sub
 

@@ -1,5 +1,8 @@
 Namespace ViewModel
 Public Class FakturaViewModel
+    Implements INotifyPropertyChanged
+
+    Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
 
     Private _datumSplatnosti As DateTime
 
@@ -9,6 +12,7 @@ Public Class FakturaViewModel
         End Get
         Set(ByVal value As DateTime)
             _datumSplatnosti = value
+            RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(String.Empty))
         End Set
     End Property
 
